@@ -1,0 +1,3 @@
+Public Class zhelp
+
+End Class
