@@ -32,10 +32,10 @@ Partial Class Form1
         Me.ClereKeywordsMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.KeesMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.FrstKeeMenuItem = New System.Windows.Forms.ToolStripTextBox()
-        Me.ScndKeeMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ThrdToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.FrthToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.FthToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ScndKeeMenuItem = New System.Windows.Forms.ToolStripTextBox()
+        Me.ThrdToolStripMenuItem = New System.Windows.Forms.ToolStripTextBox()
+        Me.FrthToolStripMenuItem = New System.Windows.Forms.ToolStripTextBox()
+        Me.FthToolStripMenuItem = New System.Windows.Forms.ToolStripTextBox()
         Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ScanmultiplMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
         Me.StartScanToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
@@ -466,8 +466,8 @@ Partial Class Form1
     Friend WithEvents HelpToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents KeesMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FrstKeeMenuItem As System.Windows.Forms.ToolStripTextBox
-    Friend WithEvents ScndKeeMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ThrdToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ScndKeeMenuItem As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ThrdToolStripMenuItem As System.Windows.Forms.ToolStripTextBox
     Friend WithEvents ClereKeywordsMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ChoozMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
@@ -501,8 +501,8 @@ Partial Class Form1
     Friend WithEvents moovpiksMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents movlocBox As System.Windows.Forms.TextBox
     Friend WithEvents ScanmultiplMenuItem2 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents FrthToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents FthToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FrthToolStripMenuItem As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents FthToolStripMenuItem As System.Windows.Forms.ToolStripTextBox
     Friend WithEvents SavSrchToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SrchHstoryMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnucntBox As System.Windows.Forms.TextBox
