@@ -13,6 +13,7 @@ Public Class Form1
         TextBox1.Left = CInt(Me.Width \ 2 - TextBox1.Width / 2)
         TextBox1.Focus()
         getbackcolor()
+        getforecolor()
         getdefaultfolder()
     End Sub
 
@@ -388,8 +389,24 @@ contin:
         Dim backcolr As String = registreky.GetValue("Backcolor", 0).ToString
         If backcolr = "" Then Exit Sub
         If backcolr = "0" Then Exit Sub
-        ListBox1.BackColor = Color.FromName(backcolr.ToString)
+        ListBox1.BackColor = namedorargb(backcolr.ToString)
     End Sub
+    Public Sub getforecolor()
+        Dim registreky As Microsoft.Win32.RegistryKey
+        registreky = My.Computer.Registry.CurrentUser
+        'reads the local value and it's associated value
+        registreky = registreky.OpenSubKey("SOFTWARE\\Resume Filter\\List Forecolor\\", False)
+        If registreky Is Nothing Then Exit Sub
+        Dim forecolr As String = registreky.GetValue("Forecolor", 0).ToString
+        If forecolr = "" Then Exit Sub
+        If forecolr = "0" Then Exit Sub
+        ListBox1.ForeColor = namedorargb(forecolr.ToString)
+    End Sub
+    'Preferences saves Color.Name: a known colour name or, for an unnamed colour, ARGB in hex.
+    Private Function namedorargb(ByVal clrname As String) As Color
+        If Color.FromName(clrname).IsKnownColor Then Return Color.FromName(clrname)
+        Return Color.FromArgb(Convert.ToInt32(clrname, 16))
+    End Function
     Public Sub getdefaultfolder()
         Dim registreky As Microsoft.Win32.RegistryKey
         registreky = My.Computer.Registry.CurrentUser
@@ -425,10 +442,10 @@ contin:
         folderslst = System.IO.Directory.GetFileSystemEntries(TextBox1.Text.ToString)
         For Each F In folderslst
             If ListBox1.Items.Contains(F.ToString) Then
-                Dim intPosition As Integer = InStrRev(F, "\")
+                Dim intPosition As Integer = InStrRev(F, IO.Path.DirectorySeparatorChar)
                 Dim intLen As Integer = Len(F)
                 intLen = intLen - intPosition
-                FileCopy(F.ToString, movlocBox.Text & "\" & Strings.Right(F, intLen))
+                FileCopy(F.ToString, movlocBox.Text & IO.Path.DirectorySeparatorChar & Strings.Right(F, intLen))
             End If
         Next
     End Sub

@@ -92,6 +92,25 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub SavedListColoursAreAppliedWhenTheMainFormLoads()
+        Dim settings As New Preferences
+        settings.bckcolorchoicebox.Text = Color.FromArgb(255, 128, 64).Name
+        settings.setbackclr()
+        settings.frcalirchoicebox.Text = Color.Navy.Name
+        settings.setforclr()
+        Using loaded As New Form1
+            Try
+                loaded.Show()
+            Finally
+                DeleteKey("SOFTWARE\\Resume Filter\\List Backcolor\\")
+                DeleteKey("SOFTWARE\\Resume Filter\\List Forecolor\\")
+            End Try
+            Assert.Equal(Color.FromArgb(255, 128, 64), loaded.ListBox1.BackColor)
+            Assert.Equal(Color.Navy, loaded.ListBox1.ForeColor)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub UnlockWritesTheUserNameWhereCheckforuserReadsIt()
         Dim unlocker As New unlock
         unlocker.usrnameBox.Text = "tester"
