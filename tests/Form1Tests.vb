@@ -67,7 +67,7 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub DefaultFolderSavedInSettingsComesBackAtLoad()
+    Public Sub DefaultFolderSavedInSettingsComesBack()
         Dim settings As New Preferences
         settings.devltBox.Text = "/home/cv"
         settings.savfldrpath()
