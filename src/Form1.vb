@@ -404,7 +404,8 @@ contin:
     End Sub
     'Preferences saves Color.Name: a known colour name or, for an unnamed colour, ARGB in hex.
     Private Function namedorargb(ByVal clrname As String) As Color
-        If Color.FromName(clrname).IsKnownColor Then Return Color.FromName(clrname)
+        Dim named As Color = Color.FromName(clrname)
+        If named.IsKnownColor Then Return named
         Return Color.FromArgb(Convert.ToInt32(clrname, 16))
     End Function
     Public Sub getdefaultfolder()
