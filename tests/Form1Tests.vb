@@ -111,6 +111,21 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub PrintListPrintsTheStagedListOnThePage()
+        ' Print List leaves the list in RichTextBox1, one entry a line, before PrintDocument1.Print().
+        main.RichTextBox1.Text = "/cv/a.txt" & Chr(13) & "/cv/c.txt" & Chr(13)
+        Dim preview As New Printing.PreviewPrintController
+        main.PrintDocument1.PrintController = preview
+        main.PrintDocument1.Print()
+        Dim pages As Printing.PreviewPageInfo() = preview.GetPreviewPageInfo()
+        Assert.Single(pages)
+        Using page As New Bitmap(pages(0).Image)
+            Assert.Contains(Enumerable.Range(0, page.Width * page.Height),
+                            Function(i) page.GetPixel(i Mod page.Width, i \ page.Width).GetBrightness() < 0.5)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub UnlockWritesTheUserNameWhereCheckforuserReadsIt()
         Dim unlocker As New unlock
         unlocker.usrnameBox.Text = "tester"
