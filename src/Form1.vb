@@ -70,7 +70,7 @@ Public Class Form1
             End If
 
             Dim adir As String = TextBox1.Text.ToString
-            afilesearch = System.IO.Directory.GetFileSystemEntries(adir.ToString)
+            afilesearch = System.IO.Directory.GetFiles(adir.ToString)
             For Each oneFile In afilesearch
                 RTBExtnded.Clear()
                 Dim objreader As New System.IO.StreamReader(oneFile)
@@ -502,7 +502,7 @@ contin:
     Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim afilesearch As Array
         Dim adir As String = TextBox1.Text.ToString
-        afilesearch = System.IO.Directory.GetFileSystemEntries(adir.ToString)
+        afilesearch = System.IO.Directory.GetFiles(adir.ToString)
         RTBExtnded.Clear()
         For Each oneFile As String In afilesearch
             Dim cntr As Integer = 0

@@ -15,6 +15,8 @@ Public Class Form1Tests
         IO.File.WriteAllText(IO.Path.Combine(folder, "a.txt"), "Knows SQL" & vbCrLf & "and more")
         IO.File.WriteAllText(IO.Path.Combine(folder, "b.txt"), "Gardener")
         IO.File.WriteAllText(IO.Path.Combine(folder, "c.txt"), "Cobol" & vbCrLf)
+        ' A subfolder is not a file to read.
+        IO.Directory.CreateDirectory(IO.Path.Combine(folder, "sub"))
         main.TextBox1.Text = folder
         main.FrstKeeMenuItem.Text = "SQL"
         main.ScndKeeMenuItem.Text = "Cobol"
