@@ -65,6 +65,7 @@ Public Class Preferences
         Application.DoEvents()
         'Save bckcolorchoicebox String In Registry KEY
         mbckclrRegKey.SetValue("Backcolor", bckcolorchoicebox.Text.ToString)
+        mbckclrRegKey.Close()
     End Sub
     Public Sub setforclr()
         Dim mbckclrRegKey As Microsoft.Win32.RegistryKey
@@ -77,6 +78,7 @@ Public Class Preferences
         Application.DoEvents()
         'Save frcalirchoicebox String In Registry KEY
         mbckclrRegKey.SetValue("Forecolor", frcalirchoicebox.Text.ToString)
+        mbckclrRegKey.Close()
     End Sub
 
     Private Sub brwseButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles brwseButton.Click
@@ -109,5 +111,6 @@ Public Class Preferences
         Application.DoEvents()
         'Save devltBox String In Registry KEY
         fdrsavekey.SetValue("Folder", devltBox.Text.ToString)
+        fdrsavekey.Close()
     End Sub
 End Class
