@@ -77,6 +77,7 @@ Public Class Form1
                 Do While objreader.EndOfStream = False
                     RTBExtnded.Text = RTBExtnded.Text & objreader.ReadLine & Chr(13)
                 Loop
+                objreader.Close()
 
                 If RTBExtnded.Text.ToString.Contains(FrstKeeMenuItem.Text.ToString) And FrstKeeMenuItem.Text.Length > 0 Or _
                    RTBExtnded.Text.ToString.Contains(ScndKeeMenuItem.Text.ToString) And ScndKeeMenuItem.Text.Length > 0 Or _
@@ -512,6 +513,7 @@ contin:
                 Dim lne As String = objReader.ReadLine()
                 RTBExtnded.Text = RTBExtnded.Text & lne & Chr(13)
             Loop
+            objReader.Close()
 
         Next
     End Sub
