@@ -472,7 +472,7 @@ contin:
                 System.IO.Directory.CreateDirectory("C:\Program Files\Ixravo Resume Filter")
             End If
             Dim fsavefrm As FleSave
-            fsavefrm = New FleSave
+            fsavefrm = FleSave
             fsavefrm.Show()
         End If
     End Sub
