@@ -26,13 +26,13 @@ Partial Class Form1
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.StartScanToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ChoozMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ChooseFolderMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SettingsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ClereKeywordsMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ClearKeywordsMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.KeesMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.FrstKeeMenuItem = New System.Windows.Forms.ToolStripTextBox()
-        Me.ScndKeeMenuItem = New System.Windows.Forms.ToolStripTextBox()
+        Me.FrstKeyMenuItem = New System.Windows.Forms.ToolStripTextBox()
+        Me.ScndKeyMenuItem = New System.Windows.Forms.ToolStripTextBox()
         Me.ThrdToolStripMenuItem = New System.Windows.Forms.ToolStripTextBox()
         Me.FrthToolStripMenuItem = New System.Windows.Forms.ToolStripTextBox()
         Me.FthToolStripMenuItem = New System.Windows.Forms.ToolStripTextBox()
@@ -40,13 +40,13 @@ Partial Class Form1
         Me.ScanmultiplMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
         Me.StartScanToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.PrntlstMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.CleerResultsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.moovpiksMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ClearResultsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.CopyListItemsMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PrintListToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SavSrchToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SrchHstoryMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.VueResumMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.VueResumeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ViewResumeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.HelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AboutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.HelpToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
@@ -68,9 +68,9 @@ Partial Class Form1
         Me.ListBox1 = New System.Windows.Forms.ListBox()
         Me.ContextMenuStrip1 = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.lstclearMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.DaleteSelectedToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.DeleteSelectedToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PrntLstToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.VueSelectedToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ViewSelectedToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.lodetxt = New System.Windows.Forms.TextBox()
         Me.movlocBox = New System.Windows.Forms.TextBox()
         Me.mnucntBox = New System.Windows.Forms.TextBox()
@@ -90,16 +90,16 @@ Partial Class Form1
         '
         'StartScanToolStripMenuItem
         '
-        Me.StartScanToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ChoozMenuItem, Me.ExitToolStripMenuItem})
+        Me.StartScanToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ChooseFolderMenuItem, Me.ExitToolStripMenuItem})
         Me.StartScanToolStripMenuItem.Name = "StartScanToolStripMenuItem"
         Me.StartScanToolStripMenuItem.Size = New System.Drawing.Size(52, 20)
         Me.StartScanToolStripMenuItem.Text = "Folder"
         '
-        'ChoozMenuItem
+        'ChooseFolderMenuItem
         '
-        Me.ChoozMenuItem.Name = "ChoozMenuItem"
-        Me.ChoozMenuItem.Size = New System.Drawing.Size(150, 22)
-        Me.ChoozMenuItem.Text = "Choose Folder"
+        Me.ChooseFolderMenuItem.Name = "ChooseFolderMenuItem"
+        Me.ChooseFolderMenuItem.Size = New System.Drawing.Size(150, 22)
+        Me.ChooseFolderMenuItem.Text = "Choose Folder"
         '
         'ExitToolStripMenuItem
         '
@@ -109,35 +109,35 @@ Partial Class Form1
         '
         'SettingsToolStripMenuItem
         '
-        Me.SettingsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ClereKeywordsMenuItem, Me.KeesMenuItem})
+        Me.SettingsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ClearKeywordsMenuItem, Me.KeesMenuItem})
         Me.SettingsToolStripMenuItem.Name = "SettingsToolStripMenuItem"
         Me.SettingsToolStripMenuItem.Size = New System.Drawing.Size(94, 20)
         Me.SettingsToolStripMenuItem.Text = "Keyword Filter"
         '
-        'ClereKeywordsMenuItem
+        'ClearKeywordsMenuItem
         '
-        Me.ClereKeywordsMenuItem.Name = "ClereKeywordsMenuItem"
-        Me.ClereKeywordsMenuItem.Size = New System.Drawing.Size(155, 22)
-        Me.ClereKeywordsMenuItem.Text = "Clear Keywords"
+        Me.ClearKeywordsMenuItem.Name = "ClearKeywordsMenuItem"
+        Me.ClearKeywordsMenuItem.Size = New System.Drawing.Size(155, 22)
+        Me.ClearKeywordsMenuItem.Text = "Clear Keywords"
         '
         'KeesMenuItem
         '
-        Me.KeesMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FrstKeeMenuItem, Me.ScndKeeMenuItem, Me.ThrdToolStripMenuItem, Me.FrthToolStripMenuItem, Me.FthToolStripMenuItem})
+        Me.KeesMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FrstKeyMenuItem, Me.ScndKeyMenuItem, Me.ThrdToolStripMenuItem, Me.FrthToolStripMenuItem, Me.FthToolStripMenuItem})
         Me.KeesMenuItem.Name = "KeesMenuItem"
         Me.KeesMenuItem.Size = New System.Drawing.Size(155, 22)
         Me.KeesMenuItem.Text = "Keywords"
         '
-        'FrstKeeMenuItem
+        'FrstKeyMenuItem
         '
-        Me.FrstKeeMenuItem.Name = "FrstKeeMenuItem"
-        Me.FrstKeeMenuItem.Size = New System.Drawing.Size(152, 23)
-        Me.FrstKeeMenuItem.Text = "First"
+        Me.FrstKeyMenuItem.Name = "FrstKeyMenuItem"
+        Me.FrstKeyMenuItem.Size = New System.Drawing.Size(152, 23)
+        Me.FrstKeyMenuItem.Text = "First"
         '
-        'ScndKeeMenuItem
+        'ScndKeyMenuItem
         '
-        Me.ScndKeeMenuItem.Name = "ScndKeeMenuItem"
-        Me.ScndKeeMenuItem.Size = New System.Drawing.Size(212, 22)
-        Me.ScndKeeMenuItem.Text = "Second"
+        Me.ScndKeyMenuItem.Name = "ScndKeyMenuItem"
+        Me.ScndKeyMenuItem.Size = New System.Drawing.Size(212, 22)
+        Me.ScndKeyMenuItem.Text = "Second"
         '
         'ThrdToolStripMenuItem
         '
@@ -178,22 +178,22 @@ Partial Class Form1
         '
         'PrntlstMenuItem
         '
-        Me.PrntlstMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CleerResultsToolStripMenuItem, Me.moovpiksMenuItem, Me.PrintListToolStripMenuItem, Me.SavSrchToolStripMenuItem, Me.SrchHstoryMenuItem})
+        Me.PrntlstMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ClearResultsToolStripMenuItem, Me.CopyListItemsMenuItem, Me.PrintListToolStripMenuItem, Me.SavSrchToolStripMenuItem, Me.SrchHstoryMenuItem})
         Me.PrntlstMenuItem.Name = "PrntlstMenuItem"
         Me.PrntlstMenuItem.Size = New System.Drawing.Size(56, 20)
         Me.PrntlstMenuItem.Text = "Results"
         '
-        'CleerResultsToolStripMenuItem
+        'ClearResultsToolStripMenuItem
         '
-        Me.CleerResultsToolStripMenuItem.Name = "CleerResultsToolStripMenuItem"
-        Me.CleerResultsToolStripMenuItem.Size = New System.Drawing.Size(155, 22)
-        Me.CleerResultsToolStripMenuItem.Text = "Clear Results"
+        Me.ClearResultsToolStripMenuItem.Name = "ClearResultsToolStripMenuItem"
+        Me.ClearResultsToolStripMenuItem.Size = New System.Drawing.Size(155, 22)
+        Me.ClearResultsToolStripMenuItem.Text = "Clear Results"
         '
-        'moovpiksMenuItem
+        'CopyListItemsMenuItem
         '
-        Me.moovpiksMenuItem.Name = "moovpiksMenuItem"
-        Me.moovpiksMenuItem.Size = New System.Drawing.Size(155, 22)
-        Me.moovpiksMenuItem.Text = "Copy List Items"
+        Me.CopyListItemsMenuItem.Name = "CopyListItemsMenuItem"
+        Me.CopyListItemsMenuItem.Size = New System.Drawing.Size(155, 22)
+        Me.CopyListItemsMenuItem.Text = "Copy List Items"
         '
         'PrintListToolStripMenuItem
         '
@@ -215,17 +215,17 @@ Partial Class Form1
         '
         'VueResumMenuItem
         '
-        Me.VueResumMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.VueResumeToolStripMenuItem})
+        Me.VueResumMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ViewResumeToolStripMenuItem})
         Me.VueResumMenuItem.Name = "VueResumMenuItem"
         Me.VueResumMenuItem.Size = New System.Drawing.Size(44, 20)
         Me.VueResumMenuItem.Text = "View"
         '
-        'VueResumeToolStripMenuItem
+        'ViewResumeToolStripMenuItem
         '
-        Me.VueResumeToolStripMenuItem.Name = "VueResumeToolStripMenuItem"
-        Me.VueResumeToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.V), System.Windows.Forms.Keys)
-        Me.VueResumeToolStripMenuItem.Size = New System.Drawing.Size(185, 22)
-        Me.VueResumeToolStripMenuItem.Text = "View Resume"
+        Me.ViewResumeToolStripMenuItem.Name = "ViewResumeToolStripMenuItem"
+        Me.ViewResumeToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.V), System.Windows.Forms.Keys)
+        Me.ViewResumeToolStripMenuItem.Size = New System.Drawing.Size(185, 22)
+        Me.ViewResumeToolStripMenuItem.Text = "View Resume"
         '
         'HelpToolStripMenuItem
         '
@@ -358,7 +358,7 @@ Partial Class Form1
         '
         'ContextMenuStrip1
         '
-        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.lstclearMenuItem, Me.DaleteSelectedToolStripMenuItem, Me.PrntLstToolStripMenuItem1, Me.VueSelectedToolStripMenuItem})
+        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.lstclearMenuItem, Me.DeleteSelectedToolStripMenuItem, Me.PrntLstToolStripMenuItem1, Me.ViewSelectedToolStripMenuItem})
         Me.ContextMenuStrip1.Name = "ContextMenuStrip1"
         Me.ContextMenuStrip1.Size = New System.Drawing.Size(155, 92)
         '
@@ -368,11 +368,11 @@ Partial Class Form1
         Me.lstclearMenuItem.Size = New System.Drawing.Size(154, 22)
         Me.lstclearMenuItem.Text = "Clear List"
         '
-        'DaleteSelectedToolStripMenuItem
+        'DeleteSelectedToolStripMenuItem
         '
-        Me.DaleteSelectedToolStripMenuItem.Name = "DaleteSelectedToolStripMenuItem"
-        Me.DaleteSelectedToolStripMenuItem.Size = New System.Drawing.Size(154, 22)
-        Me.DaleteSelectedToolStripMenuItem.Text = "Delete Selected"
+        Me.DeleteSelectedToolStripMenuItem.Name = "DeleteSelectedToolStripMenuItem"
+        Me.DeleteSelectedToolStripMenuItem.Size = New System.Drawing.Size(154, 22)
+        Me.DeleteSelectedToolStripMenuItem.Text = "Delete Selected"
         '
         'PrntLstToolStripMenuItem1
         '
@@ -380,11 +380,11 @@ Partial Class Form1
         Me.PrntLstToolStripMenuItem1.Size = New System.Drawing.Size(154, 22)
         Me.PrntLstToolStripMenuItem1.Text = "Print List"
         '
-        'VueSelectedToolStripMenuItem
+        'ViewSelectedToolStripMenuItem
         '
-        Me.VueSelectedToolStripMenuItem.Name = "VueSelectedToolStripMenuItem"
-        Me.VueSelectedToolStripMenuItem.Size = New System.Drawing.Size(154, 22)
-        Me.VueSelectedToolStripMenuItem.Text = "View Selected"
+        Me.ViewSelectedToolStripMenuItem.Name = "ViewSelectedToolStripMenuItem"
+        Me.ViewSelectedToolStripMenuItem.Size = New System.Drawing.Size(154, 22)
+        Me.ViewSelectedToolStripMenuItem.Text = "View Selected"
         '
         'lodetxt
         '
@@ -465,19 +465,19 @@ Partial Class Form1
     Friend WithEvents FolderBrowserDialog1 As System.Windows.Forms.FolderBrowserDialog
     Friend WithEvents HelpToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents KeesMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents FrstKeeMenuItem As System.Windows.Forms.ToolStripTextBox
-    Friend WithEvents ScndKeeMenuItem As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents FrstKeyMenuItem As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ScndKeyMenuItem As System.Windows.Forms.ToolStripTextBox
     Friend WithEvents ThrdToolStripMenuItem As System.Windows.Forms.ToolStripTextBox
-    Friend WithEvents ClereKeywordsMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ChoozMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ClearKeywordsMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ChooseFolderMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents StartScanToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
     Friend WithEvents RTBExtnded As rtb_hyperlinks.RichTextBoxLinks.RichTextBoxEx
     Friend WithEvents PrntlstMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents CleerResultsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ClearResultsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents VueResumMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents VueResumeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ViewResumeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents OrderToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents UnlockToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
@@ -493,12 +493,12 @@ Partial Class Form1
     Friend WithEvents ListBox1 As System.Windows.Forms.ListBox
     Friend WithEvents lodetxt As System.Windows.Forms.TextBox
     Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents DaleteSelectedToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DeleteSelectedToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PrntLstToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents VueSelectedToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ViewSelectedToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SttngsMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents lstclearMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents moovpiksMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CopyListItemsMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents movlocBox As System.Windows.Forms.TextBox
     Friend WithEvents ScanmultiplMenuItem2 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FrthToolStripMenuItem As System.Windows.Forms.ToolStripTextBox

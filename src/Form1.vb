@@ -1,8 +1,8 @@
 Public Class Form1
 
-    Private Sub ClereKeywordsMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClereKeywordsMenuItem.Click
-        FrstKeeMenuItem.Text = ""
-        ScndKeeMenuItem.Text = ""
+    Private Sub ClearKeywordsMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearKeywordsMenuItem.Click
+        FrstKeyMenuItem.Text = ""
+        ScndKeyMenuItem.Text = ""
         ThrdToolStripMenuItem.Text = ""
         FrthToolStripMenuItem.Text = ""
         FthToolStripMenuItem.Text = ""
@@ -17,7 +17,7 @@ Public Class Form1
         getdefaultfolder()
     End Sub
 
-    Private Sub ChoozMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ChoozMenuItem.Click
+    Private Sub ChooseFolderMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ChooseFolderMenuItem.Click
         If FolderBrowserDialog1.ShowDialog = DialogResult.OK Then
             TextBox1.Text = FolderBrowserDialog1.SelectedPath.ToString
         End If
@@ -60,7 +60,7 @@ Public Class Form1
             MsgBox("Windows can't find " & TextBox1.Text)
 
         Else
-            If FrstKeeMenuItem.Text = "First".ToString.ToString Then
+            If FrstKeyMenuItem.Text = "First".ToString.ToString Then
                 Dim mesg As String = "Are you sure you want to continue using the current keyword?" & Chr(13) _
                   & "It appears you haven't yet chosen a unique keyword for this search."
                 Dim Ttle As String = "Start scanning?"
@@ -79,8 +79,8 @@ Public Class Form1
                 Loop
                 objreader.Close()
 
-                If RTBExtnded.Text.ToString.Contains(FrstKeeMenuItem.Text.ToString) And FrstKeeMenuItem.Text.Length > 0 Or _
-                   RTBExtnded.Text.ToString.Contains(ScndKeeMenuItem.Text.ToString) And ScndKeeMenuItem.Text.Length > 0 Or _
+                If RTBExtnded.Text.ToString.Contains(FrstKeyMenuItem.Text.ToString) And FrstKeyMenuItem.Text.Length > 0 Or _
+                   RTBExtnded.Text.ToString.Contains(ScndKeyMenuItem.Text.ToString) And ScndKeyMenuItem.Text.Length > 0 Or _
                    RTBExtnded.Text.ToString.Contains(ThrdToolStripMenuItem.Text.ToString) And ThrdToolStripMenuItem.Text.Length > 0 Or _
                    RTBExtnded.Text.ToString.Contains(FrthToolStripMenuItem.Text.ToString) And FrthToolStripMenuItem.Text.Length > 0 Or _
                    RTBExtnded.Text.ToString.Contains(FthToolStripMenuItem.Text.ToString) And FthToolStripMenuItem.Text.Length > 0 Then
@@ -105,7 +105,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub CleerResultsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ClearResultsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim mesg As String = "Are you sure you want to clear current results?"
         Dim Ttle As String = "Clear results?"
         Dim stlye As MsgBoxStyle = MsgBoxStyle.YesNo
@@ -132,7 +132,7 @@ Public Class Form1
         abtfrm.Show()
     End Sub
 
-    Private Sub VueResumeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VueResumeToolStripMenuItem.Click
+    Private Sub ViewResumeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ViewResumeToolStripMenuItem.Click
         If ListBox1.SelectedIndex = -1 Then
             MsgBox("No entry selected")
         Else
@@ -295,7 +295,7 @@ contin:
         unlfrm.Show()
     End Sub
 
-    Private Sub CleerResultsToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CleerResultsToolStripMenuItem.Click
+    Private Sub ClearResultsToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearResultsToolStripMenuItem.Click
         ListBox1.Items.Clear()
     End Sub
 
@@ -357,7 +357,7 @@ contin:
 
     End Sub
 
-    Private Sub DaleteSelectedToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DaleteSelectedToolStripMenuItem.Click
+    Private Sub DeleteSelectedToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteSelectedToolStripMenuItem.Click
         If ListBox1.SelectedIndex = -1 Then
             MsgBox("No entry selected")
             Exit Sub
@@ -371,12 +371,12 @@ contin:
 
     End Sub
 
-    Private Sub VueSelectedToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VueSelectedToolStripMenuItem.Click
+    Private Sub ViewSelectedToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ViewSelectedToolStripMenuItem.Click
         If ListBox1.SelectedIndex = -1 Then
             MsgBox("No entry selected")
             Exit Sub
         End If
-        VueResumeToolStripMenuItem.PerformClick()
+        ViewResumeToolStripMenuItem.PerformClick()
     End Sub
 
     Private Sub SttngsMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SttngsMenuItem.Click
@@ -426,10 +426,10 @@ contin:
     End Sub
 
     Private Sub lstclearMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstclearMenuItem.Click
-        CleerResultsToolStripMenuItem.PerformClick()
+        ClearResultsToolStripMenuItem.PerformClick()
     End Sub
 
-    Private Sub moovpiksMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles moovpiksMenuItem.Click
+    Private Sub CopyListItemsMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyListItemsMenuItem.Click
         If ListBox1.Items.Count = 0 Then
             MsgBox("Resume list is emnpty.")
             Exit Sub

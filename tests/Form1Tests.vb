@@ -18,8 +18,8 @@ Public Class Form1Tests
         ' A subfolder is not a file to read.
         IO.Directory.CreateDirectory(IO.Path.Combine(folder, "sub"))
         main.TextBox1.Text = folder
-        main.FrstKeeMenuItem.Text = "SQL"
-        main.ScndKeeMenuItem.Text = "Cobol"
+        main.FrstKeyMenuItem.Text = "SQL"
+        main.ScndKeyMenuItem.Text = "Cobol"
         ' An empty keyword box takes no part in the search.
         main.ThrdToolStripMenuItem.Text = ""
         main.FrthToolStripMenuItem.Text = ""
@@ -33,10 +33,10 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub ClearKeywordsEmptiesAllFiveBoxes()
-        main.FrstKeeMenuItem.Text = "SQL"
-        main.ScndKeeMenuItem.Text = "Cobol"
-        main.ClereKeywordsMenuItem.PerformClick()
-        Assert.All({main.FrstKeeMenuItem, main.ScndKeeMenuItem, main.ThrdToolStripMenuItem, main.FrthToolStripMenuItem, main.FthToolStripMenuItem},
+        main.FrstKeyMenuItem.Text = "SQL"
+        main.ScndKeyMenuItem.Text = "Cobol"
+        main.ClearKeywordsMenuItem.PerformClick()
+        Assert.All({main.FrstKeyMenuItem, main.ScndKeyMenuItem, main.ThrdToolStripMenuItem, main.FrthToolStripMenuItem, main.FthToolStripMenuItem},
                    Sub(box) Assert.Equal("", box.Text))
     End Sub
 
@@ -52,7 +52,7 @@ Public Class Form1Tests
         main.ListBox1.Items.Clear()
         main.ListBox1.Items.AddRange({"a.txt", "b.txt", "c.txt"})
         main.ListBox1.SelectedIndex = 1
-        main.DaleteSelectedToolStripMenuItem.PerformClick()
+        main.DeleteSelectedToolStripMenuItem.PerformClick()
         Assert.Equal({"a.txt", "c.txt"}, main.ListBox1.Items.Cast(Of String)())
     End Sub
 
