@@ -23,7 +23,7 @@ Partial Class FleSave
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.nameBox = New System.Windows.Forms.TextBox
-        Me.saavButton = New System.Windows.Forms.Button
+        Me.saveButton = New System.Windows.Forms.Button
         Me.SuspendLayout()
         '
         'nameBox
@@ -33,22 +33,22 @@ Partial Class FleSave
         Me.nameBox.Size = New System.Drawing.Size(230, 20)
         Me.nameBox.TabIndex = 0
         '
-        'saavButton
+        'saveButton
         '
-        Me.saavButton.Location = New System.Drawing.Point(167, 38)
-        Me.saavButton.Name = "saavButton"
-        Me.saavButton.Size = New System.Drawing.Size(75, 22)
-        Me.saavButton.TabIndex = 1
-        Me.saavButton.Text = "Save"
-        Me.saavButton.UseVisualStyleBackColor = True
+        Me.saveButton.Location = New System.Drawing.Point(167, 38)
+        Me.saveButton.Name = "saveButton"
+        Me.saveButton.Size = New System.Drawing.Size(75, 22)
+        Me.saveButton.TabIndex = 1
+        Me.saveButton.Text = "Save"
+        Me.saveButton.UseVisualStyleBackColor = True
         '
         'FleSave
         '
-        Me.AcceptButton = Me.saavButton
+        Me.AcceptButton = Me.saveButton
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(254, 72)
-        Me.Controls.Add(Me.saavButton)
+        Me.Controls.Add(Me.saveButton)
         Me.Controls.Add(Me.nameBox)
         Me.Name = "FleSave"
         Me.Text = "Save Search As"
@@ -57,5 +57,5 @@ Partial Class FleSave
 
     End Sub
     Friend WithEvents nameBox As System.Windows.Forms.TextBox
-    Friend WithEvents saavButton As System.Windows.Forms.Button
+    Friend WithEvents saveButton As System.Windows.Forms.Button
 End Class

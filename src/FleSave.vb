@@ -1,6 +1,6 @@
 Public Class FleSave
 
-    Private Sub saavButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles saavButton.Click
+    Private Sub saveButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles saveButton.Click
         If nameBox.Text = "" Then
             MsgBox("No name entered to save.")
             Exit Sub

@@ -383,7 +383,7 @@ contin:
         Dim sttngfrm As Preferences
         sttngfrm = New Preferences
         sttngfrm.Show()
-        If TextBox1.Text.Length > 0 Then sttngfrm.devltBox.Text = TextBox1.Text.ToString
+        If TextBox1.Text.Length > 0 Then sttngfrm.defaultFolderBox.Text = TextBox1.Text.ToString
     End Sub
     Public Sub getbackcolor()
         Dim registreky As Microsoft.Win32.RegistryKey

@@ -1,7 +1,7 @@
 Imports Microsoft.Win32
 ''' <summary>
 ''' Colour choices apply to the list at once, but reach the registry under HKEY_CURRENT_USER only if
-''' the matching box is ticked. The folder is saved only through saavButton.
+''' the matching box is ticked. The folder is saved only through saveButton.
 ''' </summary>
 Public Class Preferences
     Public myCaller As Form1
@@ -36,7 +36,7 @@ Public Class Preferences
             Exit Sub
         End If
         Form1.ListBox1.ForeColor = ofd.Color
-        frcalirchoicebox.Text = ofd.Color.Name.ToString
+        forecolorchoicebox.Text = ofd.Color.Name.ToString
         If CheckBox2.CheckState = CheckState.Checked Then
             setforclr()
         End If
@@ -76,8 +76,8 @@ Public Class Preferences
             mbckclrRegKey = Registry.CurrentUser.CreateSubKey("SOFTWARE\\Resume Filter\\List Forecolor\\")
         End If
         Application.DoEvents()
-        'Save frcalirchoicebox String In Registry KEY
-        mbckclrRegKey.SetValue("Forecolor", frcalirchoicebox.Text.ToString)
+        'Save forecolorchoicebox String In Registry KEY
+        mbckclrRegKey.SetValue("Forecolor", forecolorchoicebox.Text.ToString)
         mbckclrRegKey.Close()
     End Sub
 
@@ -87,18 +87,18 @@ Public Class Preferences
         If Result = Windows.Forms.DialogResult.Cancel Then
             Exit Sub
         End If
-        devltBox.Text = fbrowse.SelectedPath.ToString
+        defaultFolderBox.Text = fbrowse.SelectedPath.ToString
 
     End Sub
 
-    Private Sub saavButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles saavButton.Click
+    Private Sub saveButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles saveButton.Click
         ' Only an empty box is rejected; the folder is not checked for existence.
-        If devltBox.Text = "" Then
+        If defaultFolderBox.Text = "" Then
             MsgBox("No path entered to save.")
             Exit Sub
         End If
         savfldrpath()
-        MsgBox("Path saved " & devltBox.Text.ToString)
+        MsgBox("Path saved " & defaultFolderBox.Text.ToString)
     End Sub
     Public Sub savfldrpath()
         Dim fdrsavekey As Microsoft.Win32.RegistryKey
@@ -109,8 +109,8 @@ Public Class Preferences
             fdrsavekey = Registry.CurrentUser.CreateSubKey("SOFTWARE\\Resume Filter\\Default Folder\\")
         End If
         Application.DoEvents()
-        'Save devltBox String In Registry KEY
-        fdrsavekey.SetValue("Folder", devltBox.Text.ToString)
+        'Save defaultFolderBox String In Registry KEY
+        fdrsavekey.SetValue("Folder", defaultFolderBox.Text.ToString)
         fdrsavekey.Close()
     End Sub
 End Class

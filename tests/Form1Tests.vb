@@ -71,7 +71,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub DefaultFolderSavedInSettingsComesBack()
         Dim settings As New Preferences
-        settings.devltBox.Text = "/home/cv"
+        settings.defaultFolderBox.Text = "/home/cv"
         settings.savfldrpath()
         main.TextBox1.Text = ""
         main.getdefaultfolder()
@@ -98,7 +98,7 @@ Public Class Form1Tests
         Dim settings As New Preferences
         settings.bckcolorchoicebox.Text = Color.FromArgb(255, 128, 64).Name
         settings.setbackclr()
-        settings.frcalirchoicebox.Text = Color.Navy.Name
+        settings.forecolorchoicebox.Text = Color.Navy.Name
         settings.setforclr()
         Using loaded As New Form1
             Try
