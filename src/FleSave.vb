@@ -6,7 +6,7 @@ Public Class FleSave
             Exit Sub
         End If
         savsearch()
-        MsgBox("Search saved " & nameBox.Text.ToString)
+        MsgBox("Search saved " & nameBox.Text)
         Me.Close()
     End Sub
     Public Sub savsearch()

@@ -60,7 +60,7 @@ Public Class Form1
             MsgBox("Windows can't find " & TextBox1.Text)
 
         Else
-            If FrstKeyMenuItem.Text = "First".ToString.ToString Then
+            If FrstKeyMenuItem.Text = "First" Then
                 Dim mesg As String = "Are you sure you want to continue using the current keyword?" & Chr(13) _
                   & "It appears you haven't yet chosen a unique keyword for this search."
                 Dim Ttle As String = "Start scanning?"
@@ -70,7 +70,7 @@ Public Class Form1
             End If
 
             Dim adir As String = TextBox1.Text.ToString
-            afilesearch = System.IO.Directory.GetFiles(adir.ToString)
+            afilesearch = System.IO.Directory.GetFiles(adir)
             For Each oneFile In afilesearch
                 RTBExtnded.Clear()
                 Dim objreader As New System.IO.StreamReader(oneFile)
@@ -79,14 +79,14 @@ Public Class Form1
                 Loop
                 objreader.Close()
 
-                If RTBExtnded.Text.ToString.Contains(FrstKeyMenuItem.Text.ToString) And FrstKeyMenuItem.Text.Length > 0 Or _
-                   RTBExtnded.Text.ToString.Contains(ScndKeyMenuItem.Text.ToString) And ScndKeyMenuItem.Text.Length > 0 Or _
-                   RTBExtnded.Text.ToString.Contains(ThrdToolStripMenuItem.Text.ToString) And ThrdToolStripMenuItem.Text.Length > 0 Or _
-                   RTBExtnded.Text.ToString.Contains(FrthToolStripMenuItem.Text.ToString) And FrthToolStripMenuItem.Text.Length > 0 Or _
-                   RTBExtnded.Text.ToString.Contains(FthToolStripMenuItem.Text.ToString) And FthToolStripMenuItem.Text.Length > 0 Then
-                    If ListBox1.Items.Contains(oneFile.ToString) Then
+                If RTBExtnded.Text.Contains(FrstKeyMenuItem.Text) And FrstKeyMenuItem.Text.Length > 0 Or _
+                   RTBExtnded.Text.Contains(ScndKeyMenuItem.Text) And ScndKeyMenuItem.Text.Length > 0 Or _
+                   RTBExtnded.Text.Contains(ThrdToolStripMenuItem.Text) And ThrdToolStripMenuItem.Text.Length > 0 Or _
+                   RTBExtnded.Text.Contains(FrthToolStripMenuItem.Text) And FrthToolStripMenuItem.Text.Length > 0 Or _
+                   RTBExtnded.Text.Contains(FthToolStripMenuItem.Text) And FthToolStripMenuItem.Text.Length > 0 Then
+                    If ListBox1.Items.Contains(oneFile) Then
                     Else
-                        ListBox1.Items.Add(oneFile.ToString)
+                        ListBox1.Items.Add(oneFile)
                     End If
                 End If
 
@@ -314,7 +314,7 @@ contin:
             MsgBox("Nothing to print.")
             Exit Sub
         End If
-        Dim file As String = System.Windows.Forms.Application.StartupPath & "\" & "Print".ToString & ".txt"
+        Dim file As String = System.Windows.Forms.Application.StartupPath & "\Print.txt"
         Using outputFile As New System.IO.StreamWriter(file)
             For Each line In RichTextBox1.Lines
                 outputFile.WriteLine(line)
@@ -383,7 +383,7 @@ contin:
         Dim sttngfrm As Preferences
         sttngfrm = New Preferences
         sttngfrm.Show()
-        If TextBox1.Text.Length > 0 Then sttngfrm.defaultFolderBox.Text = TextBox1.Text.ToString
+        If TextBox1.Text.Length > 0 Then sttngfrm.defaultFolderBox.Text = TextBox1.Text
     End Sub
     Public Sub getbackcolor()
         Dim registreky As Microsoft.Win32.RegistryKey
@@ -394,7 +394,7 @@ contin:
         Dim backcolr As String = registreky.GetValue("Backcolor", 0).ToString
         If backcolr = "" Then Exit Sub
         If backcolr = "0" Then Exit Sub
-        ListBox1.BackColor = namedorargb(backcolr.ToString)
+        ListBox1.BackColor = namedorargb(backcolr)
     End Sub
     Public Sub getforecolor()
         Dim registreky As Microsoft.Win32.RegistryKey
@@ -405,7 +405,7 @@ contin:
         Dim forecolr As String = registreky.GetValue("Forecolor", 0).ToString
         If forecolr = "" Then Exit Sub
         If forecolr = "0" Then Exit Sub
-        ListBox1.ForeColor = namedorargb(forecolr.ToString)
+        ListBox1.ForeColor = namedorargb(forecolr)
     End Sub
     'Preferences saves Color.Name: a known colour name or, for an unnamed colour, ARGB in hex.
     Private Function namedorargb(ByVal clrname As String) As Color
@@ -441,17 +441,16 @@ contin:
             Exit Sub
         End If
         movlocBox.Text = FolderBrowserDialog.SelectedPath.ToString
-        Dim gotofolder As String = movlocBox.Text.ToString
         Dim F As String
         Dim folderslst As Array
 
         folderslst = System.IO.Directory.GetFileSystemEntries(TextBox1.Text.ToString)
         For Each F In folderslst
-            If ListBox1.Items.Contains(F.ToString) Then
+            If ListBox1.Items.Contains(F) Then
                 Dim intPosition As Integer = InStrRev(F, IO.Path.DirectorySeparatorChar)
                 Dim intLen As Integer = Len(F)
                 intLen = intLen - intPosition
-                FileCopy(F.ToString, movlocBox.Text & IO.Path.DirectorySeparatorChar & Strings.Right(F, intLen))
+                FileCopy(F, movlocBox.Text & IO.Path.DirectorySeparatorChar & Strings.Right(F, intLen))
             End If
         Next
     End Sub
@@ -490,7 +489,6 @@ contin:
         OpenFileDialog1.RestoreDirectory = True
         If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         ListBox1.Items.Clear()
-        Dim inpath As String = OpenFileDialog1.InitialDirectory
         Dim objrdr As System.IO.StreamReader
         objrdr = New System.IO.StreamReader(OpenFileDialog1.FileName)
         Do Until objrdr.EndOfStream = True
@@ -503,7 +501,7 @@ contin:
     Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim afilesearch As Array
         Dim adir As String = TextBox1.Text.ToString
-        afilesearch = System.IO.Directory.GetFiles(adir.ToString)
+        afilesearch = System.IO.Directory.GetFiles(adir)
         RTBExtnded.Clear()
         For Each oneFile As String In afilesearch
             Dim cntr As Integer = 0

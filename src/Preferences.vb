@@ -20,7 +20,7 @@ Public Class Preferences
         Form1.ListBox1.BackColor = ofd.Color
         ' Name is a known colour name or, for an unnamed colour, ARGB in hex. For example, opaque
         ' RGB 255,128,64 gives "ffff8040".
-        bckcolorchoicebox.Text = ofd.Color.Name.ToString
+        bckcolorchoicebox.Text = ofd.Color.Name
         ' The box must be ticked before choosing; ticking it afterwards does not save the colour
         ' already chosen.
         If CheckBox1.CheckState = CheckState.Checked Then
@@ -36,7 +36,7 @@ Public Class Preferences
             Exit Sub
         End If
         Form1.ListBox1.ForeColor = ofd.Color
-        forecolorchoicebox.Text = ofd.Color.Name.ToString
+        forecolorchoicebox.Text = ofd.Color.Name
         If CheckBox2.CheckState = CheckState.Checked Then
             setforclr()
         End If
@@ -64,7 +64,7 @@ Public Class Preferences
         End If
         Application.DoEvents()
         'Save bckcolorchoicebox String In Registry KEY
-        mbckclrRegKey.SetValue("Backcolor", bckcolorchoicebox.Text.ToString)
+        mbckclrRegKey.SetValue("Backcolor", bckcolorchoicebox.Text)
         mbckclrRegKey.Close()
     End Sub
     Public Sub setforclr()
@@ -77,7 +77,7 @@ Public Class Preferences
         End If
         Application.DoEvents()
         'Save forecolorchoicebox String In Registry KEY
-        mbckclrRegKey.SetValue("Forecolor", forecolorchoicebox.Text.ToString)
+        mbckclrRegKey.SetValue("Forecolor", forecolorchoicebox.Text)
         mbckclrRegKey.Close()
     End Sub
 
@@ -87,7 +87,7 @@ Public Class Preferences
         If Result = Windows.Forms.DialogResult.Cancel Then
             Exit Sub
         End If
-        defaultFolderBox.Text = fbrowse.SelectedPath.ToString
+        defaultFolderBox.Text = fbrowse.SelectedPath
 
     End Sub
 
@@ -98,7 +98,7 @@ Public Class Preferences
             Exit Sub
         End If
         savfldrpath()
-        MsgBox("Path saved " & defaultFolderBox.Text.ToString)
+        MsgBox("Path saved " & defaultFolderBox.Text)
     End Sub
     Public Sub savfldrpath()
         Dim fdrsavekey As Microsoft.Win32.RegistryKey
@@ -110,7 +110,7 @@ Public Class Preferences
         End If
         Application.DoEvents()
         'Save defaultFolderBox String In Registry KEY
-        fdrsavekey.SetValue("Folder", defaultFolderBox.Text.ToString)
+        fdrsavekey.SetValue("Folder", defaultFolderBox.Text)
         fdrsavekey.Close()
     End Sub
 End Class
